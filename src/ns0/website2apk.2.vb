@@ -45,7 +45,7 @@ Partial Public NotInheritable Class website2apk
     ''' <summary>
     ''' Saves settings before closing the splash and Convt forms.
     ''' </summary>
-    Private Sub website2apk_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub website2apk_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
         Splashscreen1.Close()
         Convt.Close()
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class website2apk
     ''' Probes for Java by starting "java" with no window. If Start throws, the user can open the
     ''' Java download page, and the form closes either way.
     ''' </summary>
-    Private Sub website2apk_Load(sender As Object, e As EventArgs)
+    Private Sub website2apk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Splashscreen1.Hide()
         TextBox3.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         Dim a As New Process()
@@ -228,10 +228,54 @@ Partial Public NotInheritable Class website2apk
         End If
     End Function
     ''' <summary>
+    ''' Makes the work folder and puts the two templates there from the program's folder: data.7z,
+    ''' and data2.7z with the ads.
+    ''' </summary>
+    Sub copycode()
+        My.Computer.FileSystem.CreateDirectory(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro"))
+        For Each template As String In {"data.7z", "data2.7z"}
+            My.Computer.FileSystem.CopyFile(Path.Combine(My.Application.Info.DirectoryPath, template), Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro", template), True)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Build > Test: once ToolStripButton19_Click_1 has rewritten the template, apktool builds data
+    ''' into data.apk, signapk signs it into apkbuild.apk with the key pair that Load wrote, and
+    ''' Convert aligns and copies it. Every step runs in the work folder that the first one set.
+    ''' </summary>
+    Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
+        progression = False
+        ToolStripButton19_Click_1()
+        If progression = True Then
+            RunTool("apktool", "b data -o data.apk")
+            RunTool("java", "-jar signapk.jar testkey.x509.pem testkey.pk8 data.apk apkbuild.apk")
+            Convert()
+        End If
+    End Sub
+    Private Sub RunTool(file As String, arguments As String)
+        Dim a As New Process()
+        Dim info As New ProcessStartInfo(file, arguments)
+        info.UseShellExecute = False
+        info.CreateNoWindow = True
+        a.StartInfo = info
+        a.Start()
+        a.WaitForExit()
+    End Sub
+    ''' <summary>
+    ''' Build > Release: an activated copy builds as Build > Test does, with the release key that Load
+    ''' wrote; any other is offered Register.
+    ''' </summary>
+    Sub ReleaseMode()
+        If A2AFint = 1 Then
+            TestToolStripMenuItem.PerformClick()
+        Else
+            Register.ShowDialog()
+        End If
+    End Sub
+    ''' <summary>
     ''' Runs on a timercopy tick after Convert. It reports success only if the copied APK exists,
     ''' then disables the timer, so it fires once per build.
     ''' </summary>
-    Private Sub timercode(sender As Object, e As EventArgs)
+    Private Sub timercode(sender As Object, e As EventArgs) Handles timercopy.Tick
         Dim dest As String = TextBox2.Text & ".apk"
         ' When TextBox3 holds a rooted path, the inner Combine result is rooted and the outer
         ' Combine returns it unchanged. This checks the same file Convert copied.
@@ -247,10 +291,10 @@ Partial Public NotInheritable Class website2apk
         End If
         timercopy.Enabled = False
     End Sub
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         Process.Start("http://html2apk.example/")
     End Sub
-    Private Sub url(sender As Object, e As EventArgs)
+    Private Sub url(sender As Object, e As EventArgs) Handles web.Click
         Button1.Enabled = False
         Label1.Text = "URL: "
         TextBox1.ReadOnly = False
@@ -265,7 +309,7 @@ Partial Public NotInheritable Class website2apk
             TextBox1.Focus()
         End If
     End Sub
-    Private Sub localwebsite(sender As Object, e As EventArgs)
+    Private Sub localwebsite(sender As Object, e As EventArgs) Handles local.Click
         TextBox1.TabStop = False
         Button1.Enabled = True
         Label1.Text = "Directory of Local Website:"
@@ -281,13 +325,13 @@ Partial Public NotInheritable Class website2apk
             Button1.Focus()
         End If
     End Sub
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles InstructionsToolStripMenuItem.Click
         Process.Start("http://html2apk.example/FAQs")
     End Sub
-    Private Sub clear(sender As Object, e As EventArgs)
+    Private Sub clear(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged, RadioButton3.CheckedChanged
         TextBox1.Text = ""
     End Sub
-    Private Sub enablecustomsplash(sender As Object, e As EventArgs)
+    Private Sub enablecustomsplash(sender As Object, e As EventArgs) Handles RadioButton6.CheckedChanged
         Button5.TabStop = True
         If RadioButton6.Checked = True Then
             Button5.Enabled = True
@@ -299,7 +343,7 @@ Partial Public NotInheritable Class website2apk
             splashbox.ImageLocation = TextBox4.Text
         End If
     End Sub
-    Private Sub DefaultSplash(sender As Object, e As EventArgs)
+    Private Sub DefaultSplash(sender As Object, e As EventArgs) Handles RadioButton4.CheckedChanged
         Button5.TabStop = False
         If RadioButton4.Checked = True Then
             Button5.Enabled = False
@@ -308,7 +352,7 @@ Partial Public NotInheritable Class website2apk
             splashbox.Image = My.Resources.splash
         End If
     End Sub
-    Private Sub NoSplash(sender As Object, e As EventArgs)
+    Private Sub NoSplash(sender As Object, e As EventArgs) Handles RadioButton5.CheckedChanged
         Button5.TabStop = False
         If RadioButton5.Checked = True Then
             Button5.Enabled = False
@@ -317,7 +361,7 @@ Partial Public NotInheritable Class website2apk
             splashbox.Image = New Bitmap(splashbox.ClientSize.Width, splashbox.ClientSize.Height)
         End If
     End Sub
-    Private Sub choosesplash(sender As Object, e As EventArgs)
+    Private Sub choosesplash(sender As Object, e As EventArgs) Handles Button5.Click
         OpenFileDialog2.Filter = "PNG Files (*.png)|*.png"
         OpenFileDialog2.FilterIndex = 1
         OpenFileDialog2.Title = "Select Splash Screen for Your Web App"
@@ -329,7 +373,7 @@ Partial Public NotInheritable Class website2apk
     ''' The checked radio's text is used as the index file name. Example: "C:\site" + "\" + that
     ''' name. TextBox1 is set only when that file exists in the chosen folder.
     ''' </summary>
-    Private Sub browse2(sender As Object, e As EventArgs)
+    Private Sub browse2(sender As Object, e As EventArgs) Handles Button1.Click
         ' The dialog result is not checked. On cancel, SelectedPath keeps its earlier value, which
         ' is empty the first time.
         FolderBrowserDialog1.ShowDialog()
@@ -354,7 +398,7 @@ Partial Public NotInheritable Class website2apk
         FolderBrowserDialog2.ShowDialog()
         TextBox3.Text = FolderBrowserDialog2.SelectedPath
     End Sub
-    Private Sub chooseicon(sender As Object, e As EventArgs)
+    Private Sub chooseicon(sender As Object, e As EventArgs) Handles Button2.Click
         OpenFileDialog1.Filter = "PNG Files (*.png)|*.png"
         OpenFileDialog1.FilterIndex = 1
         OpenFileDialog1.Title = "Select Icon for Your Web App"
@@ -364,7 +408,7 @@ Partial Public NotInheritable Class website2apk
     Private Sub aboutmenu(sender As Object, e As EventArgs)
         About.ShowDialog()
     End Sub
-    Private Sub registernow(sender As Object, e As EventArgs)
+    Private Sub registernow(sender As Object, e As EventArgs) Handles PictureBox4.Click
         If A2AFint = 1 Then
             MsgBox("You Are Already Activated!!!", , "Website 2 APK Builder")
         Else
@@ -374,29 +418,29 @@ Partial Public NotInheritable Class website2apk
     ''' <summary>
     ''' Applies only while unregistered (A2AFint 0).
     ''' </summary>
-    Private Sub StretchImage(sender As Object, e As EventArgs)
+    Private Sub StretchImage(sender As Object, e As EventArgs) Handles PictureBox4.MouseEnter
         If A2AFint = 0 Then
             PictureBox4.SizeMode = PictureBoxSizeMode.StretchImage
         End If
     End Sub
-    Private Sub ZoomImage(sender As Object, e As EventArgs)
+    Private Sub ZoomImage(sender As Object, e As EventArgs) Handles PictureBox4.MouseLeave
 
         If A2AFint = 0 Then
             PictureBox4.SizeMode = PictureBoxSizeMode.Zoom
         End If
 
     End Sub
-    Private Sub RegisterApp(sender As Object, e As EventArgs)
+    Private Sub RegisterApp(sender As Object, e As EventArgs) Handles TextBox6.Click
         If TextBox6.ReadOnly = True Then
             Register.ShowDialog()
         End If
     End Sub
-    Private Sub RegisterApp2(sender As Object, e As EventArgs)
+    Private Sub RegisterApp2(sender As Object, e As EventArgs) Handles TextBox7.Click
         If TextBox7.ReadOnly = True Then
             Register.ShowDialog()
         End If
     End Sub
-    Private Sub RegisterApp4(sender As Object, e As EventArgs)
+    Private Sub RegisterApp4(sender As Object, e As EventArgs) Handles TextBox9.Click
         If TextBox9.ReadOnly = True Then
             Register.ShowDialog()
         End If
@@ -404,17 +448,17 @@ Partial Public NotInheritable Class website2apk
     ''' <summary>
     ''' Tests TextBox9, the same as RegisterApp4.
     ''' </summary>
-    Private Sub RegisterApp5(sender As Object, e As EventArgs)
+    Private Sub RegisterApp5(sender As Object, e As EventArgs) Handles TextBox8.Click
         If TextBox9.ReadOnly = True Then
             Register.ShowDialog()
         End If
     End Sub
-    Private Sub Registerapp8(sender As Object, e As EventArgs)
+    Private Sub Registerapp8(sender As Object, e As EventArgs) Handles PictureBox3.Click, PictureBox5.Click, PictureBox6.Click, PictureBox7.Click, PictureBox8.Click, PictureBox9.Click, PictureBox12.Click
         If A2AFint = 0 Then
             Register.ShowDialog()
         End If
     End Sub
-    Private Sub RegisterApp7(sender As Object, e As EventArgs)
+    Private Sub RegisterApp7(sender As Object, e As EventArgs) Handles Button6.Click
         If A2AFint = 1 Then
             Permissions.ShowDialog()
         Else
@@ -428,7 +472,7 @@ Partial Public NotInheritable Class website2apk
     End Sub
     Private Sub visit5(sender As Object, e As EventArgs)
     End Sub
-    Private Sub choosecheck(sender As Object, e As EventArgs)
+    Private Sub choosecheck(sender As Object, e As EventArgs) Handles Button7.Click
         OpenFileDialog3.Filter = "HTML Files (*.html)|*.html"
         OpenFileDialog3.FilterIndex = 1
         OpenFileDialog3.Title = "Select Custom Error Page"
@@ -440,13 +484,13 @@ Partial Public NotInheritable Class website2apk
             TextBox10.Text = OpenFileDialog3.FileName
         End If
     End Sub
-    Private Sub enablecustomwheel(sender As Object, e As EventArgs)
+    Private Sub enablecustomwheel(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged
         Button7.TabStop = True
         If RadioButton7.Checked = True Then
             Button7.Enabled = True
         End If
     End Sub
-    Private Sub DefaultWheel(sender As Object, e As EventArgs)
+    Private Sub DefaultWheel(sender As Object, e As EventArgs) Handles RadioButton9.CheckedChanged
         Button7.TabStop = False
         If RadioButton9.Checked = True Then
             Button7.Enabled = False
@@ -606,7 +650,7 @@ Partial Public NotInheritable Class website2apk
     End Sub
     Private Sub visit3rel(sender As Object, e As EventArgs) Handles RadioButton15.CheckedChanged
     End Sub
-    Private Sub aboutsavedialog(sender As Object, e As EventArgs)
+    Private Sub aboutsavedialog(sender As Object, e As EventArgs) Handles TextBox8.TextChanged
         My.Settings.About_Dialog_Text = TextBox8.Text
     End Sub
     ''' <summary>

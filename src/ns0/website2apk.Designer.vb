@@ -1,4 +1,5 @@
 Namespace ns0
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class website2apk
     Inherits System.Windows.Forms.Form
 
@@ -1654,5 +1655,36 @@ Partial Class website2apk
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckForUpdatesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents confexitcheck As System.Windows.Forms.CheckBox
+    Friend WithEvents dot As System.Windows.Forms.Label
+    Friend WithEvents extlinkcheck As System.Windows.Forms.CheckBox
+    Friend WithEvents fullscreen As System.Windows.Forms.CheckBox
+    Friend WithEvents overviewmodecheck As System.Windows.Forms.CheckBox
+    Friend WithEvents pname As System.Windows.Forms.Label
+    Friend WithEvents progressbox As System.Windows.Forms.GroupBox
+    Friend WithEvents sharetext As System.Windows.Forms.TextBox
+    Friend WithEvents splashgroup As System.Windows.Forms.GroupBox
 End Class
 End Namespace

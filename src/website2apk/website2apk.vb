@@ -1,46 +1,16 @@
 Imports System.ComponentModel
 Imports System.Xml
 
-Namespace website2apk
+Namespace ns0
 Partial Public Class website2apk
     Inherits System.Windows.Forms.Form
 
-    Private icontainer_0 As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
     Friend WithEvents local As System.Windows.Forms.RadioButton
     Friend WithEvents web As System.Windows.Forms.RadioButton
-    Friend WithEvents http As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
     Friend WithEvents titlecheck As System.Windows.Forms.CheckBox
     Friend WithEvents zoomcheck As System.Windows.Forms.CheckBox
-    Friend WithEvents splashbox As System.Windows.Forms.PictureBox
-    Friend WithEvents wheelbox As System.Windows.Forms.PictureBox
-    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents autorotate As System.Windows.Forms.RadioButton
-    Friend WithEvents landscape As System.Windows.Forms.RadioButton
-    Friend WithEvents portrait As System.Windows.Forms.RadioButton
-    Friend WithEvents duration As System.Windows.Forms.TextBox
-    Friend WithEvents highcache As System.Windows.Forms.RadioButton
-    Friend WithEvents defaultcache As System.Windows.Forms.RadioButton
-    Friend WithEvents nocache As System.Windows.Forms.RadioButton
-    Friend WithEvents exitmode2 As System.Windows.Forms.RadioButton
     Friend WithEvents selectcheck As System.Windows.Forms.CheckBox
     Friend WithEvents scrollcheck As System.Windows.Forms.CheckBox
     Friend WithEvents open_project_dialog As System.Windows.Forms.OpenFileDialog
@@ -478,7 +448,7 @@ Partial Public Class website2apk
         My.Forms.Resol.ShowDialog()
     End Sub
 
-    Private Sub DownloadMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DownloadMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem1.Click
         ' This opens the product's download page in the system's default handler for the address.
         Process.Start("http://html2apk.example/download.html")
     End Sub
@@ -490,8 +460,8 @@ Partial Public Class website2apk
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            If disposing AndAlso icontainer_0 IsNot Nothing Then
-                icontainer_0.Dispose()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

@@ -309,25 +309,25 @@ Partial Public NotInheritable Class website2apk
                     If wheel = True Then
                         If ComboBox1.SelectedIndex = 0 Then
                             wheelbox.Image = My.Resources.wheel2
-                            My.Resources.wheel2.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel2.Save("data/res/drawable/wheel.png")
                         ElseIf ComboBox1.SelectedIndex = 1 Then
                             wheelbox.Image = My.Resources.wheel
-                            My.Resources.wheel.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel.Save("data/res/drawable/wheel.png")
                         ElseIf ComboBox1.SelectedIndex = 2 Then
                             wheelbox.Image = My.Resources.wheel5
-                            My.Resources.wheel5.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel5.Save("data/res/drawable/wheel.png")
                         ElseIf ComboBox1.SelectedIndex = 3 Then
                             wheelbox.Image = My.Resources.wheel4
-                            My.Resources.wheel4.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel4.Save("data/res/drawable/wheel.png")
                         ElseIf ComboBox1.SelectedIndex = 4 Then
                             wheelbox.Image = My.Resources.wheel6
-                            My.Resources.wheel6.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel6.Save("data/res/drawable/wheel.png")
                         ElseIf ComboBox1.SelectedIndex = 5 Then
                             wheelbox.Image = My.Resources.wheel7
-                            My.Resources.wheel7.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel7.Save("data/res/drawable/wheel.png")
                         ElseIf ComboBox1.SelectedIndex = 6 Then
                             wheelbox.Image = My.Resources.wheel8
-                            My.Resources.wheel8.Save("data\res\drawable\wheel.png")
+                            My.Resources.wheel8.Save("data/res/drawable/wheel.png")
                         End If
                     Else
                         My.Computer.FileSystem.DeleteFile("data\res\drawable\wheel.png")

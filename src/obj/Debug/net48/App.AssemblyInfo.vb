@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Website2APK"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+0711295e4c67b43f2197a37781f3c2c43036048c"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+c14052d11fee9a320fe86ec1026dcc6cadbd5af5"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Website2APK"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Website2APK"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 

@@ -246,7 +246,7 @@ Partial Public NotInheritable Class website2apk
         progression = False
         ToolStripButton19_Click_1()
         If progression = True Then
-            RunTool("apktool", "b data -o data.apk")
+            RunTool("apktool", "b -nc data -o data.apk")
             RunTool("java", "-jar signapk.jar testkey.x509.pem testkey.pk8 data.apk apkbuild.apk")
             Convert()
         End If

@@ -323,7 +323,7 @@ Partial Public Class website2apk
                             If reader.ReadInnerXml().ToString() = "True" Then
                                 exitmode2.Checked = True
                             Else
-                                zoomcheck.Checked = False
+                                exitmode0.Checked = True
                             End If
                         Case "ErrorPage"
                             temp = reader.ReadInnerXml().ToString()
@@ -357,7 +357,7 @@ Partial Public Class website2apk
                             ' nothing was selected. Loading "-1" clears the selection again. An
                             ' empty or non-numeric value makes Convert.ToInt32 throw
                             ' FormatException.
-                            ComboBox3.SelectedIndex = Convert.ToInt32(reader.ReadInnerXml().ToString())
+                            ComboBox3.SelectedIndex = System.Convert.ToInt32(reader.ReadInnerXml().ToString())
                         Case "CacheMode"
                             temp = reader.ReadInnerXml().ToString()
                             If temp = "Default" Then

@@ -17,6 +17,8 @@ Module BuildTests
             Check(Read(app, "AndroidManifest.xml").Contains("package=""com.ixdalin.website2apk"""), "package name")
             Check(Read(app, "res/values/strings.xml").Contains("<string name=""app_name"">Demo App</string>"), "app name")
             Check(Read(app, "smali/com/ixdalin/website2apk/MainActivity.smali").Contains("""http://example.org/app"""), "address in smali")
+            Check(Read(app, "AndroidManifest.xml").Contains("android:screenOrientation=""user"""), "auto-rotate")
+            Check(File.ReadAllBytes(Path.Combine(app, "res/drawable/splash.png")).SequenceEqual(My.Resources.back), "default splash")
         Next
     End Sub
 

@@ -39,7 +39,7 @@ Module Runner
         answerer.Start()
         My.Application.Run(New String() {})
         ' Reached only once the program has ended.
-        RunTest("StartTests.ClosingMainWindowEndsProgram", Sub() Check(Splashscreen1.IsDisposed OrElse Not Splashscreen1.Visible, "start form closed"))
+        RunTest("StartTests.ClosingMainWindowEndsProgram", Sub() Check(Application.OpenForms.Count = 0, "no window left open"))
         Console.WriteLine("{0} passed, {1} failed", passed, failed)
         Environment.Exit(If(failed = 0, 0, 1))
     End Sub

@@ -83,7 +83,10 @@ Module ChoiceTests
         Dim strings = Read(app, "res/values/strings.xml"), bools = Read(app, "res/values/bools.xml")
         Check(Read(app, "AndroidManifest.xml").Contains("android:screenOrientation=""portrait"""), "portrait")
         Check(strings.Contains(">NoCache<") AndAlso strings.Contains("<string name=""centre"">true</string>"), "no cache, wheel at centre")
-        Check(bools.Contains("<bool name=""dblexit"">false</bool>") AndAlso bools.Contains("<bool name=""TextSelection"">true</bool>") AndAlso Not bools.Contains(">true</bool>".Replace(">", "Zoom"">")), "exit mode and extras off")
+        For Each flag In {"CacheEnabled", "LongClick", "PluginState", "SaveFormData", "ScrollBars", "WideView", "Zoom", "OverView", "extlink", "confexit", "fullscr", "dblexit"}
+            Check(bools.Contains("<bool name=""" & flag & """>false</bool>"), flag & " false")
+        Next
+        Check(bools.Contains("<bool name=""TextSelection"">true</bool>"), "text selection on")
         Check(Read(app, "res/values/styles.xml").Contains("Theme.NoTitleBar"), "no title bar")
         Check(File.ReadAllBytes(Path.Combine(app, "res/drawable/splash.png")).SequenceEqual(My.Resources.white), "blank splash")
         Check(File.ReadAllBytes(Path.Combine(app, "res/drawable/wheel.png")).SequenceEqual(File.ReadAllBytes(wheelFile)), "wheel from file")

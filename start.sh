@@ -8,4 +8,5 @@ dotnet build src/App.vbproj -nologo -v q
 python3 stubs/licence_server.py & stub=$!
 trap 'kill $stub' EXIT
 export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all LANG=C
-$([ -n "${DISPLAY:-}" ] || echo xvfb-run -a -s "-screen 0 1280x1024x24") mono src/bin/Debug/net48/Website2APK.exe
+xvfb=(); [ -n "${DISPLAY:-}" ] || xvfb=(xvfb-run -a -s "-screen 0 1280x1024x24")
+"${xvfb[@]}" mono src/bin/Debug/net48/Website2APK.exe

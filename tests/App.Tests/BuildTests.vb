@@ -4,7 +4,6 @@ Module BuildTests
     ''' <summary>Build > Test of a web address, twice in a row: a signed, aligned APK each time.</summary>
     Sub WebUrlBuildsSignedAlignedApk()
         Website2apk.web.PerformClick()
-        Website2apk.TextBox1.Text = "http://example.org/app"
         Website2apk.TextBox2.Text = "Demo App"
         For Each round In {1, 2}
             Website2apk.TextBox1.Text = "http://example.org/app"

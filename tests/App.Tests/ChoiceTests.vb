@@ -1,6 +1,9 @@
 Imports System.IO
 
 Module ChoiceTests
+    ''' <summary>The bools of res/values/bools.xml that the Extras and the exit mode set.</summary>
+    Private ReadOnly ExtraFlags As String() = {"CacheEnabled", "LongClick", "PluginState", "SaveFormData", "ScrollBars", "WideView", "Zoom", "OverView", "extlink", "confexit", "fullscr", "dblexit"}
+
     Private Function ImageFile(width As Integer) As String
         Dim file = Path.Combine(NewFolder(), "image.png")
         Using picture As New Bitmap(width, width)
@@ -51,7 +54,7 @@ Module ChoiceTests
         Next
         Check(strings.Contains(">Try it<") AndAlso strings.Contains("<string name=""share_subject"">Choices</string>"), "share text and title")
         Check(Read(app, "res/values/integers.xml").Contains(">3000<"), "splash duration")
-        For Each flag In {"CacheEnabled", "LongClick", "PluginState", "SaveFormData", "ScrollBars", "WideView", "Zoom", "OverView", "extlink", "confexit", "fullscr", "dblexit"}
+        For Each flag In ExtraFlags
             Check(bools.Contains("<bool name=""" & flag & """>true</bool>"), flag & " true")
         Next
         Check(bools.Contains("<bool name=""TextSelection"">false</bool>"), "text selection off")
@@ -83,7 +86,7 @@ Module ChoiceTests
         Dim strings = Read(app, "res/values/strings.xml"), bools = Read(app, "res/values/bools.xml")
         Check(Read(app, "AndroidManifest.xml").Contains("android:screenOrientation=""portrait"""), "portrait")
         Check(strings.Contains(">NoCache<") AndAlso strings.Contains("<string name=""centre"">true</string>"), "no cache, wheel at centre")
-        For Each flag In {"CacheEnabled", "LongClick", "PluginState", "SaveFormData", "ScrollBars", "WideView", "Zoom", "OverView", "extlink", "confexit", "fullscr", "dblexit"}
+        For Each flag In ExtraFlags
             Check(bools.Contains("<bool name=""" & flag & """>false</bool>"), flag & " false")
         Next
         Check(bools.Contains("<bool name=""TextSelection"">true</bool>"), "text selection on")

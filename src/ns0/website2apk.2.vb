@@ -365,9 +365,10 @@ Partial Public NotInheritable Class website2apk
         OpenFileDialog2.Filter = "PNG Files (*.png)|*.png"
         OpenFileDialog2.FilterIndex = 1
         OpenFileDialog2.Title = "Select Splash Screen for Your Web App"
-        OpenFileDialog2.ShowDialog()
-        TextBox4.Text = OpenFileDialog2.FileName
-        splashbox.ImageLocation = OpenFileDialog2.FileName
+        If OpenFileDialog2.ShowDialog() = DialogResult.OK Then
+            TextBox4.Text = OpenFileDialog2.FileName
+            splashbox.ImageLocation = OpenFileDialog2.FileName
+        End If
     End Sub
     ''' <summary>
     ''' The checked radio's text is used as the index file name. Example: "C:\site" + "\" + that
@@ -393,10 +394,8 @@ Partial Public NotInheritable Class website2apk
         If TextBox1.Text <> "" Then Button1.Text = "Change..."
     End Sub
     Private Sub browse(sender As Object, e As EventArgs) Handles Button3.Click
-        ' The dialog result is not checked. On cancel, TextBox3 takes whatever SelectedPath
-        ' already holds.
-        FolderBrowserDialog2.ShowDialog()
-        TextBox3.Text = FolderBrowserDialog2.SelectedPath
+        ' On cancel, TextBox3 keeps its folder, the desktop until one is chosen.
+        If FolderBrowserDialog2.ShowDialog() = DialogResult.OK Then TextBox3.Text = FolderBrowserDialog2.SelectedPath
     End Sub
     Private Sub chooseicon(sender As Object, e As EventArgs) Handles Button2.Click
         OpenFileDialog1.Filter = "PNG Files (*.png)|*.png"
@@ -654,11 +653,11 @@ Partial Public NotInheritable Class website2apk
         My.Settings.About_Dialog_Text = TextBox8.Text
     End Sub
     ''' <summary>
-    ''' End stops the process at once, without raising FormClosing. The settings save in
-    ''' website2apk_FormClosing does not happen on this path.
+    ''' Closes as the title bar does, so website2apk_FormClosing saves the settings and ends the
+    ''' program.
     ''' </summary>
     Private Sub Exit_Button_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
-        End
+        Close()
     End Sub
     Private Sub NEWCALL(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
         ' The message box only offers OK, so the four boxes are always cleared.

@@ -130,8 +130,8 @@ Partial Public NotInheritable Class website2apk
                 ' Each edit reads and rewrites the whole file, so a Replace only matches while the
                 ' template still holds its original text. Calls without an encoding argument write
                 ' UTF-8, while those passing Encoding.Default write the system ANSI code page.
-                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("tagline", TextBox8.Text), False)
-                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("YourAppName", TextBox2.Text), False)
+                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("tagline", ResourceText(TextBox8.Text)), False)
+                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("YourAppName", ResourceText(TextBox2.Text)), False)
                 My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\apktool.yml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\apktool.yml"))).Replace("1.0", TextBox9.Text), False, System.Text.Encoding.Default)
                 My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\apktool.yml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\apktool.yml"))).Replace("versionCode: '1'", "versionCode: '" + TextBox11.Text + "'"), False, System.Text.Encoding.Default)
 
@@ -201,8 +201,8 @@ Partial Public NotInheritable Class website2apk
                     My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\bools.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\bools.xml"))).Replace("<bool name=""confexit"">false</bool>", "<bool name=""confexit"">true</bool>"), False)
                 End If
                 ' The share title reuses the app title from TextBox2.
-                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("sharetitle", TextBox2.Text), False)
-                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("sharetextval", sharetext.Text), False)
+                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("sharetitle", ResourceText(TextBox2.Text)), False)
+                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\res\values\strings.xml"))).Replace("sharetextval", ResourceText(sharetext.Text)), False)
 
 
                 If exitmode0.Checked = True Then
@@ -271,10 +271,10 @@ Partial Public NotInheritable Class website2apk
                 ' built-in resources.
                 If local.Checked = True Then
                     My.Computer.FileSystem.CopyDirectory(TextBox1.Text, IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\assets"), True)
-                    My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\assets\404r.html"), My.Resources._404r, True)
+                    My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\assets\404r.html"), My.Resources._404r, False)
 
                     If RadioButton3.Checked = True Then
-                        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\assets\index.html"), My.Resources.indexhtm, True)
+                        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(startpath, "Ixdalin\Website 2 APK Builder Pro\data\assets\index.html"), My.Resources.indexhtm, False)
                     End If
                 Else
                     If TextBox1.Text.StartsWith("http://") Then
@@ -357,6 +357,12 @@ Partial Public NotInheritable Class website2apk
                 progression = True
             End If
         End If
+    End Function
+    ''' <summary>
+    ''' Text as an Android string resource holds it: "Bob's & Co" gives Bob\'s &amp; Co.
+    ''' </summary>
+    Private Function ResourceText(text As String) As String
+        Return text.Replace("\", "\\").Replace("&", "&amp;").Replace("<", "&lt;").Replace("'", "\'").Replace("""", "\""")
     End Function
 End Class
 End Namespace

@@ -27,10 +27,10 @@ Partial Public Class website2apk
         save_project_dialog.Title = "Save Project"
         save_project_dialog.FilterIndex = 1
         save_project_dialog.Filter = "Website 2 APK Apps (*.webapp)|*.webapp"
-        open_project_dialog.FileName = ""
+        save_project_dialog.FileName = ""
         save_project_dialog.ShowDialog()
         ' The return value of ShowDialog is ignored. Cancel is detected only by an empty FileName,
-        ' which holds because the name is reset to "" after each successful save.
+        ' which holds because the name is reset to "" before the dialog opens.
         If save_project_dialog.FileName = "" Then
             Exit Sub
         End If
@@ -367,10 +367,10 @@ Partial Public Class website2apk
                             Else
                                 highcache.Checked = True
                             End If
-                        Case "Admob_Interstitial_ID"
-                            TextBox11.Text = reader.ReadInnerXml().ToString()
-                        Case "Admob_Banner_ID"
-                            TextBox11.Text = reader.ReadInnerXml().ToString()
+                        Case "AdMob_Interstitial_ID"
+                            My.Settings.Inter_ID = reader.ReadInnerXml().ToString()
+                        Case "AdMob_Banner_ID"
+                            My.Settings.AdID = reader.ReadInnerXml().ToString()
                         Case "AppTitleBar"
                             ' Booleans are stored as the exact strings "True" and "False". Any
                             ' other text, including "true", counts as unchecked.

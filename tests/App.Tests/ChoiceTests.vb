@@ -25,14 +25,14 @@ Module ChoiceTests
         Dim errorPage = Path.Combine(NewFolder("error.html"), "error.html")
         w.web.PerformClick()
         w.TextBox1.Text = "https://example.org/secure"
-        w.TextBox2.Text = "Choices"
+        w.TextBox2.Text = "Bob's Choices & More"
         w.landscape.PerformClick()
         w.highcache.PerformClick()
         w.exitmode2.PerformClick()
         w.ComboBox1.SelectedIndex = 2
         w.ComboBox3.SelectedIndex = 2
         w.duration.Text = "3000"
-        w.sharetext.Text = "Try it"
+        w.sharetext.Text = "Try it, it's free"
         For Each box As CheckBox In w.GroupBox13.Controls
             box.Checked = True
         Next
@@ -52,7 +52,7 @@ Module ChoiceTests
         For Each position In {"end", "top", "right"}
             Check(strings.Contains("<string name=""" & position & """>true</string>"), "wheel at " & position)
         Next
-        Check(strings.Contains(">Try it<") AndAlso strings.Contains("<string name=""share_subject"">Choices</string>"), "share text and title")
+        Check(strings.Contains(">""Try it, it's free""<") AndAlso strings.Contains("<string name=""share_subject"">""Bob's Choices &amp; More""</string>"), "share text and title")
         Check(Read(app, "res/values/integers.xml").Contains(">3000<"), "splash duration")
         For Each flag In ExtraFlags
             Check(bools.Contains("<bool name=""" & flag & """>true</bool>"), flag & " true")
@@ -115,6 +115,7 @@ Module ChoiceTests
         Check(w.TextBox1.Text = "", "folder cleared")
         w.RadioButton3.PerformClick()
         ChooseFolder(w.Button1, w.FolderBrowserDialog1, site)
+        File.WriteAllText(Path.Combine(site, "index.html"), "<html>old</html>")
         w.TextBox2.Text = "Htm"
         Dim app = Decode(BuildTest(NewFolder()))
         Check(Read(app, "assets/index.html") = My.Resources.indexhtm AndAlso File.Exists(Path.Combine(app, "assets/index.htm")), "built-in index.html")
@@ -146,6 +147,12 @@ Module ChoiceTests
         Answer(Reply("Save", project), Reply("OK"))
         w.SaveToolStripMenuItem.PerformClick()
         Check(Messages.SequenceEqual({"Project Saved Successfully"}), "saved")
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(project)
+        doc.SelectSingleNode("//AdMob_Banner_ID").InnerText = "ca-app-pub-1/2"
+        doc.SelectSingleNode("//AdMob_Interstitial_ID").InnerText = "ca-app-pub-1/3"
+        doc.Save(project)
+        Dim versionCode = w.TextBox11.Text
         Answer(Reply("OK"))
         w.NewToolStripMenuItem.PerformClick()
         Check(w.TextBox1.Text = "" AndAlso w.TextBox2.Text = "" AndAlso w.TextBox10.Text = "", "fields cleared")
@@ -168,6 +175,7 @@ Module ChoiceTests
         Check(w.landscape.Checked AndAlso w.exitmode0.Checked AndAlso w.highcache.Checked AndAlso w.RadioButton5.Checked, "orientation, exit, cache, splash")
         Check(w.RadioButton7.Checked AndAlso w.TextBox10.Text = errorPage AndAlso w.duration.Text = "2500" AndAlso w.ComboBox3.SelectedIndex = 3, "error page, duration, wheel location")
         Check(w.titlecheck.Checked AndAlso Not w.selectcheck.Checked AndAlso w.flashcheck.Checked AndAlso Not w.cachecheck.Checked, "extras")
+        Check(My.Settings.AdID = "ca-app-pub-1/2" AndAlso My.Settings.Inter_ID = "ca-app-pub-1/3" AndAlso w.TextBox11.Text = versionCode, "ad IDs, version code kept")
         w.web.PerformClick()
         w.RadioButton9.PerformClick()
         w.RadioButton4.PerformClick()

@@ -1,7 +1,10 @@
 Imports System.IO
 
 Module StartTests
-    ''' <summary>The start: the main window with all its controls, the work folder filled.</summary>
+    ''' <summary>
+    ''' The start: the main window with all its controls, the work folder filled, the desktop as the
+    ''' output folder.
+    ''' </summary>
     Sub StartOpensMainWindow()
         WaitFor(Function() Website2apk.Visible, "main window shown")
         Check(Website2apk.Text.EndsWith("(Unregistered)"), "unregistered title, got " & Website2apk.Text)
@@ -12,6 +15,9 @@ Module StartTests
         Next
         WaitFor(Function() File.Exists(Path.Combine(WorkFolder, "data", "AndroidManifest.xml")), "data/ unpacked")
         Check(File.ReadAllBytes(Path.Combine(WorkFolder, "testkey.pk8")).SequenceEqual(My.Resources.testkey), "test key written")
+        Answer(Reply("Cancel"))
+        Website2apk.Button3.PerformClick()
+        Check(Website2apk.TextBox3.Text = desktop, "output folder still the desktop after a cancelled choice")
     End Sub
 
     ''' <summary>A key stored before the start is refused by the licence server and removed.</summary>

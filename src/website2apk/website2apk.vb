@@ -243,9 +243,6 @@ Partial Public Class website2apk
         writer.Close()
         writer = Nothing
         MessageBox.Show("Project Saved Successfully")
-        ' Clearing the name keeps the empty check above valid for the next time the dialog is
-        ' cancelled.
-        save_project_dialog.FileName = ""
     End Sub
 
     Private Sub OpenToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click

@@ -1,5 +1,5 @@
 Imports System.IO
-Namespace ns0
+Namespace Website_2_APK_Builder_Pro
 Partial Public NotInheritable Class website2apk
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace ns0
+Namespace Website_2_APK_Builder_Pro
 ''' <summary>
 ''' Values that the forms share. Where the code knows one value under two names, the second name
 ''' is a property that stands for the first.

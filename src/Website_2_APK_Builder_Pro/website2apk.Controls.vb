@@ -1,4 +1,4 @@
-Namespace ns0
+Namespace Website_2_APK_Builder_Pro
 Partial Public NotInheritable Class website2apk
     Inherits System.Windows.Forms.Form
 

@@ -5,7 +5,7 @@ Imports System.Windows
 Imports System.Windows.Forms
 Imports System.Xml
 
-Namespace ns0
+Namespace Website_2_APK_Builder_Pro
 Partial Public NotInheritable Class website2apk
     Inherits Form
 

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Xml
 
-Namespace ns0
+Namespace Website_2_APK_Builder_Pro
 Partial Public Class website2apk
     Inherits System.Windows.Forms.Form
 

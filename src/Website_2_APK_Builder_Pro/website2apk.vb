@@ -81,22 +81,22 @@ Partial Public NotInheritable Class website2apk
         End Try
         copycode()
         ' Cleared here so repeated loads do not add to the previous 8 entries.
-        A2AFstring = ""
-        A2AFcollection.Clear()
+        PermissionText = ""
+        ChosenPermissions.Clear()
 
-        ' Always adds exactly 8 entries. Entry i holds "i" when item i of A2AFcollection1 is
+        ' Always adds exactly 8 entries. Entry i holds "i" when item i of PermissionBoxes is
         ' checked and "" otherwise. Example: only 2 and 5 checked gives "", "2", "", "", "5", "",
         ' "", "".
         For a2b As Integer = 1 To 8
-            If A2AFcollection1(a2b).checked = True Then
-                A2AFstringBuilder.AppendLine(A2AFcollection2(a2b))
-                A2AFcollection.Add(a2b.ToString)
+            If PermissionBoxes(a2b).checked = True Then
+                PermissionBuilder.AppendLine(PermissionLines(a2b))
+                ChosenPermissions.Add(a2b.ToString)
             Else
-                A2AFcollection.Add("")
+                ChosenPermissions.Add("")
             End If
         Next
 
-        A2AFstring = A2AFstringBuilder.ToString
+        PermissionText = PermissionBuilder.ToString
         ' Sets the current directory to the work folder. This must come before the Shell and
         ' CreateDirectory calls below, because 7za, data.7z and "res" are named relative to it.
         System.IO.Directory.SetCurrentDirectory(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro"))
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class website2apk
         My.Computer.FileSystem.CreateDirectory("res")
         My.Computer.FileSystem.CreateDirectory("res\drawable")
         ' Moving from the initial -1 to 1 raises wheelchange. That sets the wheel preview and sets
-        ' WheelB to True.
+        ' PresetWheel to True.
         ComboBox1.SelectedIndex = 1
         ComboBox3.SelectedIndex = 0
         TextBox8.Text = My.Settings.About_Dialog_Text
@@ -214,14 +214,14 @@ Partial Public NotInheritable Class website2apk
         timercopy.Enabled = True
         Try
             ' Deletes the extracted template and re-extracts it, so the next build starts from a
-            ' fresh copy. A2AFbool picks data2.7z (ads enabled) or data.7z. The extraction is not
-            ' awaited.
+            ' fresh copy. AdsTemplateUnpacked picks data2.7z (ads enabled) or data.7z. The extraction
+            ' is not awaited.
             If My.Computer.FileSystem.DirectoryExists(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data")) Then
                 Directory.Delete(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data"), True)
             End If
         Catch
         End Try
-        If A2AFbool = False Then
+        If AdsTemplateUnpacked = False Then
             Shell("7za -y x data.7z", AppWinStyle.Hide)
         Else
             Shell("7za -y x data2.7z", AppWinStyle.Hide)
@@ -502,11 +502,11 @@ Partial Public NotInheritable Class website2apk
         wheelchoose.ShowDialog()
         If wheelchoose.FileName <> "OpenFileDialog4" Then
             wheelbox.ImageLocation = wheelchoose.FileName
-            WheelB = False
+            PresetWheel = False
         End If
     End Sub
     ''' <summary>
-    ''' Removes any wheel.png left in res\drawable. WheelB True marks a preset wheel, while
+    ''' Removes any wheel.png left in res\drawable. PresetWheel True marks a preset wheel, while
     ''' choosekeycode sets it False for a custom file.
     ''' </summary>
     Private Sub wheelchange(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -514,7 +514,7 @@ Partial Public NotInheritable Class website2apk
             System.IO.File.Delete(System.IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\res\drawable\wheel.png"))
         Catch
         End Try
-        WheelB = True
+        PresetWheel = True
         ' Index to resource mapping is not in name order: 0 is wheel2, 1 is wheel, 2 is wheel5, 3
         ' is wheel4, 4 is wheel6, 5 is wheel7, 6 is wheel8. Reordering the combo items requires
         ' changing this too.
@@ -596,13 +596,14 @@ Partial Public NotInheritable Class website2apk
     End Sub
     ''' <summary>
     ''' Runs only on a user click. When registered, it swaps the template to data2.7z and waits for
-    ''' 7za with this form disabled. A2AFbool set to True makes later clicks skip the re-extraction.
+    ''' 7za with this form disabled. AdsTemplateUnpacked set to True makes later clicks skip the
+    ''' re-extraction.
     ''' </summary>
     Private Sub admob2(sender As Object, e As EventArgs) Handles RadioButton15.Click
         If A2AFint = 1 Then
             Button9.Enabled = True
             RadioButton15.Checked = True
-            If A2AFbool = False Then
+            If AdsTemplateUnpacked = False Then
                 Try
                     Directory.Delete(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data"), True)
                 Catch
@@ -622,7 +623,7 @@ Partial Public NotInheritable Class website2apk
                 a.WaitForExit()
                 Admob.Text = "Configure AdMob"
                 Admob.Button1.Enabled = True
-                A2AFbool = True
+                AdsTemplateUnpacked = True
             End If
         Else
             ' Setting Checked in code does not raise Click, so admob3 does not run here and the
@@ -641,7 +642,7 @@ Partial Public NotInheritable Class website2apk
         Catch
         End Try
 
-        A2AFbool = False
+        AdsTemplateUnpacked = False
         Shell("7za -y x data.7z", AppWinStyle.Hide)
         Button9.Enabled = False
     End Sub

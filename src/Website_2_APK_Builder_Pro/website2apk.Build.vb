@@ -14,7 +14,7 @@ Partial Public NotInheritable Class website2apk
     ''' has no Return, so it always yields Nothing. Success shows only as progression being set at
     ''' the end, which is skipped if any unhandled exception leaves the method early.
     ''' </summary>
-    Private Function ToolStripButton19_Click_1() As Object
+    Private Function RewriteTemplate() As Object
         ' The checks run in a fixed order and only the first empty field is reported. Focus then
         ' goes to the control that fills that field, which is a browse button for paths and the
         ' text box otherwise.

@@ -23,7 +23,7 @@ Partial Public Class website2apk
 
 #Region "Save/Open Project"
 
-    Private Sub SaveToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         save_project_dialog.Title = "Save Project"
         save_project_dialog.FilterIndex = 1
         save_project_dialog.Filter = "Website 2 APK Apps (*.webapp)|*.webapp"
@@ -245,7 +245,7 @@ Partial Public Class website2apk
         MessageBox.Show("Project Saved Successfully")
     End Sub
 
-    Private Sub OpenToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
 
         open_project_dialog.Filter = "Website 2 APK Apps (*.webapp)|*.webapp"
         open_project_dialog.FilterIndex = 1

@@ -238,13 +238,13 @@ Partial Public NotInheritable Class website2apk
         Next
     End Sub
     ''' <summary>
-    ''' Build > Test: once ToolStripButton19_Click_1 has rewritten the template, apktool builds data
+    ''' Build > Test: once RewriteTemplate has rewritten the template, apktool builds data
     ''' into data.apk, signapk signs it into apkbuild.apk with the key pair that Load wrote, and
     ''' Convert aligns and copies it. Every step runs in the work folder that the first one set.
     ''' </summary>
     Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
         progression = False
-        ToolStripButton19_Click_1()
+        RewriteTemplate()
         If progression = True Then
             RunTool("apktool", "b -nc data -o data.apk")
             RunTool("java", "-jar signapk.jar testkey.x509.pem testkey.pk8 data.apk apkbuild.apk")
@@ -291,7 +291,7 @@ Partial Public NotInheritable Class website2apk
         End If
         timercopy.Enabled = False
     End Sub
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Process.Start("http://html2apk.example/")
     End Sub
     Private Sub url(sender As Object, e As EventArgs) Handles web.Click
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class website2apk
             Button1.Focus()
         End If
     End Sub
-    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles InstructionsToolStripMenuItem.Click
+    Private Sub instructions(sender As Object, e As EventArgs) Handles InstructionsToolStripMenuItem.Click
         Process.Start("http://html2apk.example/FAQs")
     End Sub
     Private Sub clear(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged, RadioButton3.CheckedChanged
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class website2apk
     End Sub
     Private Sub visit5(sender As Object, e As EventArgs)
     End Sub
-    Private Sub choosecheck(sender As Object, e As EventArgs) Handles Button7.Click
+    Private Sub chooseerrorpage(sender As Object, e As EventArgs) Handles Button7.Click
         OpenFileDialog3.Filter = "HTML Files (*.html)|*.html"
         OpenFileDialog3.FilterIndex = 1
         OpenFileDialog3.Title = "Select Custom Error Page"
@@ -483,19 +483,19 @@ Partial Public NotInheritable Class website2apk
             TextBox10.Text = OpenFileDialog3.FileName
         End If
     End Sub
-    Private Sub enablecustomwheel(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged
+    Private Sub enablecustomerror(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged
         Button7.TabStop = True
         If RadioButton7.Checked = True Then
             Button7.Enabled = True
         End If
     End Sub
-    Private Sub DefaultWheel(sender As Object, e As EventArgs) Handles RadioButton9.CheckedChanged
+    Private Sub DefaultErrorPage(sender As Object, e As EventArgs) Handles RadioButton9.CheckedChanged
         Button7.TabStop = False
         If RadioButton9.Checked = True Then
             Button7.Enabled = False
         End If
     End Sub
-    Private Sub choosekeycode(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub choosewheel(sender As Object, e As EventArgs) Handles Button8.Click
         wheelchoose.Filter = "PNG Files (*.png)|*.png"
         wheelchoose.FilterIndex = 1
         wheelchoose.Title = "Select Progress Wheel for Your App"
@@ -507,7 +507,7 @@ Partial Public NotInheritable Class website2apk
     End Sub
     ''' <summary>
     ''' Removes any wheel.png left in res\drawable. PresetWheel True marks a preset wheel, while
-    ''' choosekeycode sets it False for a custom file.
+    ''' choosewheel sets it False for a custom file.
     ''' </summary>
     Private Sub wheelchange(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Try
@@ -588,7 +588,7 @@ Partial Public NotInheritable Class website2apk
             Register.ShowDialog()
         End If
     End Sub
-    Private Sub visit7rel(sender As Object, e As EventArgs) Handles ReleaseToolStripMenuItem.Click
+    Private Sub release(sender As Object, e As EventArgs) Handles ReleaseToolStripMenuItem.Click
         ReleaseMode()
     End Sub
     Private Sub configadmob(sender As Object, e As EventArgs) Handles Button9.Click
@@ -599,7 +599,7 @@ Partial Public NotInheritable Class website2apk
     ''' 7za with this form disabled. AdsTemplateUnpacked set to True makes later clicks skip the
     ''' re-extraction.
     ''' </summary>
-    Private Sub admob2(sender As Object, e As EventArgs) Handles RadioButton15.Click
+    Private Sub enableadmob(sender As Object, e As EventArgs) Handles RadioButton15.Click
         If A2AFint = 1 Then
             Button9.Enabled = True
             RadioButton15.Checked = True
@@ -626,8 +626,8 @@ Partial Public NotInheritable Class website2apk
                 AdsTemplateUnpacked = True
             End If
         Else
-            ' Setting Checked in code does not raise Click, so admob3 does not run here and the
-            ' template is left as it was.
+            ' Setting Checked in code does not raise Click, so disableadmob does not run here and
+            ' the template is left as it was.
             Register.ShowDialog()
             RadioButton14.Checked = True
         End If
@@ -636,7 +636,7 @@ Partial Public NotInheritable Class website2apk
     ''' Restores the plain template. Shell does not wait, so this returns before data.7z is fully
     ''' extracted.
     ''' </summary>
-    Private Sub admob3(sender As Object, e As EventArgs) Handles RadioButton14.Click
+    Private Sub disableadmob(sender As Object, e As EventArgs) Handles RadioButton14.Click
         Try
             Directory.Delete(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data"), True)
         Catch
@@ -660,7 +660,7 @@ Partial Public NotInheritable Class website2apk
     Private Sub Exit_Button_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Close()
     End Sub
-    Private Sub NEWCALL(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
+    Private Sub newproject(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
         ' The message box only offers OK, so the four boxes are always cleared.
         MsgBox("Do you want to create a new project!" & vbNewLine & "This will clear all fields...")
         For Each box As TextBox In {TextBox1, TextBox2, TextBox4, TextBox10}

@@ -71,7 +71,6 @@ Partial Public NotInheritable Class website2apk
                 End If
                 a = a + 1
             Loop
-            PermissionText = ""
             PermissionText = PermissionBuilder.ToString
 
             ' Cancel stops here, after the permission lists above have already been rebuilt.
@@ -212,15 +211,12 @@ Partial Public NotInheritable Class website2apk
                     ' turns it off.
                     My.Computer.FileSystem.WriteAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\bools.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\bools.xml"))).Replace("<bool name=""dblexit"">true</bool>", "<bool name=""dblexit"">false</bool>"), False)
                 End If
-                Dim st As String = "Light"
-
                 If fullscreen.Checked = True Then
                     My.Computer.FileSystem.WriteAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\bools.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\bools.xml"))).Replace("<bool name=""fullscr"">false</bool>", "<bool name=""fullscr"">true</bool>"), False)
                 End If
                 If titlecheck.Checked = True Then
-                    ' With titlecheck set, every "NoTitleBar" in styles.xml becomes "Light", the
-                    ' value of st.
-                    My.Computer.FileSystem.WriteAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\styles.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\styles.xml"))).Replace("NoTitleBar", st), False)
+                    ' With titlecheck set, every "NoTitleBar" in styles.xml becomes "Light".
+                    My.Computer.FileSystem.WriteAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\styles.xml"), (My.Computer.FileSystem.ReadAllText(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\res\values\styles.xml"))).Replace("NoTitleBar", "Light"), False)
                 End If
                 ' Portrait stays as the template has it unless landscape or autorotate is chosen.
                 ' Autorotate writes "user", the Android orientation that follows the device.

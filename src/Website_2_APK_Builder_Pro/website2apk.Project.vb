@@ -241,7 +241,6 @@ Partial Public Class website2apk
         ' Close flushes the buffered output and releases the file. Without it the document may be
         ' truncated and the file stays locked.
         writer.Close()
-        writer = Nothing
         MessageBox.Show("Project Saved Successfully")
     End Sub
 
@@ -273,7 +272,7 @@ Partial Public Class website2apk
                         Case "Type"
                             ' ReadInnerXml consumes the whole element and leaves the reader after
                             ' its end tag. Each branch must therefore call it exactly once.
-                            If reader.ReadInnerXml().ToString() = "Web" Then
+                            If reader.ReadInnerXml() = "Web" Then
                                 web.Checked = True
                                 local.Checked = False
                             Else
@@ -281,21 +280,21 @@ Partial Public Class website2apk
                                 web.Checked = False
                             End If
                         Case "AppTitle"
-                            TextBox2.Text = reader.ReadInnerXml().ToString()
+                            TextBox2.Text = reader.ReadInnerXml()
                         Case "PackageBlock1"
-                            TextBox5.Text = reader.ReadInnerXml().ToString()
+                            TextBox5.Text = reader.ReadInnerXml()
                         Case "PackageBlock2"
-                            TextBox6.Text = reader.ReadInnerXml().ToString()
+                            TextBox6.Text = reader.ReadInnerXml()
                         Case "PackageBlock3"
-                            TextBox7.Text = reader.ReadInnerXml().ToString()
+                            TextBox7.Text = reader.ReadInnerXml()
                         Case "VersionName"
-                            TextBox9.Text = reader.ReadInnerXml().ToString()
+                            TextBox9.Text = reader.ReadInnerXml()
                         Case "VersionCode"
-                            TextBox11.Text = reader.ReadInnerXml().ToString()
+                            TextBox11.Text = reader.ReadInnerXml()
                         Case "AppOrientation"
                             ' A local copy is needed because ReadInnerXml can be called only once
                             ' per element; the value is then compared against several options.
-                            temp = reader.ReadInnerXml().ToString()
+                            temp = reader.ReadInnerXml()
                             If temp = "Portrait" Then
                                 portrait.Checked = True
                             ElseIf temp = "Landscape" Then
@@ -305,25 +304,23 @@ Partial Public Class website2apk
                             End If
                         Case "OutputDir"
 
-                            TextBox3.Text = reader.ReadInnerXml().ToString()
+                            TextBox3.Text = reader.ReadInnerXml()
                         Case "StartupPage"
-                            ' A local copy is needed because ReadInnerXml can be called only once
-                            ' per element; the value is then compared against several options.
-                            If reader.ReadInnerXml().ToString() = "index.html" Then
+                            If reader.ReadInnerXml() = "index.html" Then
                                 RadioButton1.Checked = True
                             Else
                                 RadioButton3.Checked = True
                             End If
                         Case "AboutText"
-                            TextBox8.Text = reader.ReadInnerXml().ToString()
+                            TextBox8.Text = reader.ReadInnerXml()
                         Case "ExitMode"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 exitmode2.Checked = True
                             Else
                                 exitmode0.Checked = True
                             End If
                         Case "ErrorPage"
-                            temp = reader.ReadInnerXml().ToString()
+                            temp = reader.ReadInnerXml()
                             If temp = "Default" Then
                                 RadioButton9.Checked = True
                             Else
@@ -331,7 +328,7 @@ Partial Public Class website2apk
                                 TextBox10.Text = temp
                             End If
                         Case "SplashImg"
-                            temp = reader.ReadInnerXml().ToString()
+                            temp = reader.ReadInnerXml()
                             If temp = "Default" Then
                                 RadioButton4.Checked = True
                             ElseIf temp = "Blank" Then
@@ -344,19 +341,19 @@ Partial Public Class website2apk
                                 splashbox.ImageLocation = temp
                             End If
                         Case "WebURL"
-                            TextBox1.Text = reader.ReadInnerXml().ToString()
+                            TextBox1.Text = reader.ReadInnerXml()
                         Case "SplashDuration"
-                            duration.Text = reader.ReadInnerXml().ToString()
+                            duration.Text = reader.ReadInnerXml()
                         Case "ProgressWheel"
-                            wheelbox.ImageLocation = reader.ReadInnerXml().ToString()
+                            wheelbox.ImageLocation = reader.ReadInnerXml()
                         Case "WheelLocation"
                             ' The saved value is whatever SelectedIndex was, including -1 when
                             ' nothing was selected. Loading "-1" clears the selection again. An
                             ' empty or non-numeric value makes Convert.ToInt32 throw
                             ' FormatException.
-                            ComboBox3.SelectedIndex = System.Convert.ToInt32(reader.ReadInnerXml().ToString())
+                            ComboBox3.SelectedIndex = System.Convert.ToInt32(reader.ReadInnerXml())
                         Case "CacheMode"
-                            temp = reader.ReadInnerXml().ToString()
+                            temp = reader.ReadInnerXml()
                             If temp = "Default" Then
                                 defaultcache.Checked = True
                             ElseIf temp = "NoCache" Then
@@ -365,61 +362,61 @@ Partial Public Class website2apk
                                 highcache.Checked = True
                             End If
                         Case "AdMob_Interstitial_ID"
-                            My.Settings.Inter_ID = reader.ReadInnerXml().ToString()
+                            My.Settings.Inter_ID = reader.ReadInnerXml()
                         Case "AdMob_Banner_ID"
-                            My.Settings.AdID = reader.ReadInnerXml().ToString()
+                            My.Settings.AdID = reader.ReadInnerXml()
                         Case "AppTitleBar"
                             ' Booleans are stored as the exact strings "True" and "False". Any
                             ' other text, including "true", counts as unchecked.
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 titlecheck.Checked = True
                             Else
                                 titlecheck.Checked = False
                             End If
                         Case "ZoomControls"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 zoomcheck.Checked = True
                             Else
                                 zoomcheck.Checked = False
                             End If
                         Case "scrollbars"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 scrollcheck.Checked = True
                             Else
                                 scrollcheck.Checked = False
                             End If
                         Case "textselect"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 selectcheck.Checked = True
                             Else
                                 selectcheck.Checked = False
                             End If
                         Case "cacheenable"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 cachecheck.Checked = True
                             Else
                                 cachecheck.Checked = False
                             End If
                         Case "formdata"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 formdatacheck.Checked = True
                             Else
                                 formdatacheck.Checked = False
                             End If
                         Case "longclick"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 longclickcheck.Checked = True
                             Else
                                 longclickcheck.Checked = False
                             End If
                         Case "wideview"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 wideviewcheck.Checked = True
                             Else
                                 wideviewcheck.Checked = False
                             End If
                         Case "Flash"
-                            If reader.ReadInnerXml().ToString() = "True" Then
+                            If reader.ReadInnerXml() = "True" Then
                                 flashcheck.Checked = True
                             Else
                                 flashcheck.Checked = False

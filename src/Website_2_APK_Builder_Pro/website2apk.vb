@@ -81,7 +81,6 @@ Partial Public NotInheritable Class website2apk
         End Try
         copycode()
         ' Cleared here so repeated loads do not add to the previous 8 entries.
-        PermissionText = ""
         ChosenPermissions.Clear()
 
         ' Always adds exactly 8 entries. Entry i holds "i" when item i of PermissionBoxes is
@@ -190,8 +189,7 @@ Partial Public NotInheritable Class website2apk
         System.IO.Directory.SetCurrentDirectory(Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro"))
         timercopy.Start()
         Convt.Label1.Text = "Finalising..."
-        ' Value must lie within the bar's Minimum and Maximum, or the setter throws.
-        Convt.ProgressBar1.Value = 100
+        Convt.ProgressBar1.Value = Convt.ProgressBar1.Maximum
         Dim a As New Process()
         ' The argument 4 aligns uncompressed entries on 4-byte boundaries. It reads apkbuild.apk
         ' and writes apkbuild2.apk in the work folder.
@@ -550,11 +548,11 @@ Partial Public NotInheritable Class website2apk
         End If
     End Sub
     ''' <summary>
-    ''' Lets through only Enter (13), Backspace (8) and numeric characters. Text pasted into the box
+    ''' Lets through only Enter, Backspace and numeric characters. Text pasted into the box
     ''' is not filtered by this handler.
     ''' </summary>
     Private Sub numberonly2(sender As Object, e As KeyPressEventArgs) Handles TextBox11.KeyPress
-        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not IsNumeric(e.KeyChar) Then
+        If Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not IsNumeric(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
@@ -568,7 +566,7 @@ Partial Public NotInheritable Class website2apk
     ''' Same key filter as numberonly2, applied to duration.
     ''' </summary>
     Private Sub numberonly5(sender As Object, e As KeyPressEventArgs) Handles duration.KeyPress
-        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not IsNumeric(e.KeyChar) Then
+        If Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not IsNumeric(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub

@@ -113,7 +113,7 @@ Partial Public NotInheritable Class website2apk
                 ' This is the slash form used inside smali class references; the manifest takes
                 ' the dotted form instead. For example, "com", "example" and "app" give
                 ' "com/example/app" here and "com.example.app" in the manifest.
-                Dim mystring2 As String = TextBox5.Text + "/" + TextBox6.Text + "/" + TextBox7.Text
+                Dim smaliPackage As String = TextBox5.Text + "/" + TextBox6.Text + "/" + TextBox7.Text
                 Dim d As New IO.DirectoryInfo(IO.Path.Combine(desktop, "Ixdalin\Website 2 APK Builder Pro\data\smali\com\tortefen\yourwebapp"))
                 Dim theFiles As IO.FileInfo() = d.GetFiles
                 Dim f As IO.FileInfo
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class website2apk
                     ' written over the template's own package path. This has to happen before the
                     ' folders are renamed further down, because this path is fixed to the template
                     ' names.
-                    My.Computer.FileSystem.WriteAllText(f.FullName, (My.Computer.FileSystem.ReadAllText(f.FullName)).Replace("com/tortefen/yourwebapp", mystring2), False, System.Text.Encoding.Default)
+                    My.Computer.FileSystem.WriteAllText(f.FullName, (My.Computer.FileSystem.ReadAllText(f.FullName)).Replace("com/tortefen/yourwebapp", smaliPackage), False, System.Text.Encoding.Default)
                     d1 = d1 + 1
                 Loop
                 ' Each edit reads and rewrites the whole file, so a Replace only matches while the

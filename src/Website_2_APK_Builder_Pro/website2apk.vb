@@ -86,10 +86,10 @@ Partial Public NotInheritable Class website2apk
         ' Always adds exactly 8 entries. Entry i holds "i" when item i of PermissionBoxes is
         ' checked and "" otherwise. Example: only 2 and 5 checked gives "", "2", "", "", "5", "",
         ' "", "".
-        For a2b As Integer = 1 To 8
-            If PermissionBoxes(a2b).checked = True Then
-                PermissionBuilder.AppendLine(PermissionLines(a2b))
-                ChosenPermissions.Add(a2b.ToString)
+        For i As Integer = 1 To 8
+            If PermissionBoxes(i).checked = True Then
+                PermissionBuilder.AppendLine(PermissionLines(i))
+                ChosenPermissions.Add(i.ToString)
             Else
                 ChosenPermissions.Add("")
             End If

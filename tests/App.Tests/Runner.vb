@@ -14,6 +14,8 @@ Module Runner
     ''' <summary>Titles of the dialogs answered, and the texts of the message boxes among them.</summary>
     Public ReadOnly Dialogs As New List(Of String)
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The dialogs answered, disposed once the program has ended (see Main).</summary>
+    Private ReadOnly answered As New List(Of Form)
     Public ReadOnly WorkFolder As String = Path.Combine(desktop, "Ixdalin", "Website 2 APK Builder Pro")
 
     <STAThread>
@@ -40,6 +42,9 @@ Module Runner
         My.Application.Run(New String() {})
         ' Reached only once the program has ended.
         RunTest("StartTests.ClosingMainWindowEndsProgram", Sub() Check(Application.OpenForms.Count = 0, "no window left open"))
+        ' A closed dialog keeps its owner, and Mono's exit could finalize it after the owner's fonts,
+        ' laying out the owner with a freed font.
+        answered.ForEach(Sub(f) f.Dispose())
         Console.WriteLine("{0} passed, {1} failed", passed, failed)
         Environment.Exit(If(failed = 0, 0, 1))
     End Sub
@@ -90,6 +95,7 @@ Module Runner
     Function Reply(Optional button As String = Nothing, Optional text As String = Nothing) As Action(Of Form)
         Return Sub(f As Form)
                    Dialogs.Add(f.Text)
+                   answered.Add(f)
                    Dim message = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                    If message IsNot Nothing Then Messages.Add(message.GetValue(f))
                    Dim controls = AllControls(f)
